@@ -1,0 +1,7 @@
+Option Strict Off
+Option Explicit On
+Imports VB = Microsoft.VisualBasic
+
+Partial Friend Class main_Renamed
+	Inherits System.Windows.Forms.Form
+End Class
