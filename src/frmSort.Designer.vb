@@ -1,6 +1,6 @@
 Option Strict Off
 Option Explicit On
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Friend Class frmSort
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Friend Class frmSort
 #Region "Windows フォーム デザイナによって生成されたコード "
 	<System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
 		MyBase.New()

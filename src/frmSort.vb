@@ -1,6 +1,6 @@
 Option Strict Off
 Option Explicit On
-Friend Class frmSort
+Partial Friend Class frmSort
 	Inherits System.Windows.Forms.Form
 	
 	Private Sub cmdReturn_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdReturn.Click
