@@ -4,6 +4,27 @@ Partial Friend Class main_Renamed
 #Region "Windows フォーム デザイナで生成されたコード "
 #End Region 
 	Public Sub orderList()
+		' JIS（シフトJIS）コード順の文字列：1バイト文字（&H20～&H7E、&HA1～&HDF）に続けて
+		' 2バイト文字（&H8140～&HFC4B）のうち文字のあるもの。同じ文字は最初の位置だけに置く
+		Dim sjis As System.Text.Encoding = System.Text.Encoding.GetEncoding(932)
+		Dim chrList As New System.Text.StringBuilder
+		Dim used As New System.Collections.Generic.HashSet(Of String)
+		Dim code As Integer
+		Dim moji As String
+		For code = &H20 To &HDF
+			If code <= &H7E Or code >= &HA1 Then
+				moji = sjis.GetString(New Byte() {code})
+				used.Add(moji)
+				chrList.Append(moji)
+			End If
+		Next code
+		For code = &H8140 To &HFC4B
+			moji = sjis.GetString(New Byte() {code \ 256, code Mod 256})
+			If moji.Length = 1 And moji <> "?" And moji <> ChrW(&HFFFD) Then
+				If used.Add(moji) Then chrList.Append(moji)
+			End If
+		Next code
+		JISchr = chrList.ToString
 	End Sub
 	'-------------------------------------------------
 	'全てのボタンを使用可能に戻す

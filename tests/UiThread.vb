@@ -1,3 +1,5 @@
+Imports System.IO
+Imports System.Reflection
 Imports System.Threading
 Imports System.Windows.Forms
 Imports Xunit
@@ -6,13 +8,15 @@ Imports Xunit
 
 ''' <summary>
 ''' The program's forms are default instances (My.Forms), kept per thread, so every test runs its
-''' body on this one thread, where the main form is shown once, as the program shows it.
+''' body on this one thread, where the main form is shown as the program shows it.
 ''' </summary>
 Module UiThread
     Private ReadOnly work As New System.Collections.Concurrent.BlockingCollection(Of Action)
     Private ReadOnly worker As Thread = StartWorker()
 
     Private Function StartWorker() As Thread
+        ' Settings left by an earlier run would change what the program starts with.
+        File.Delete(ConfigFile)
         Dim t As New Thread(Sub()
                                 For Each a As Action In work.GetConsumingEnumerable()
                                     a()
@@ -23,6 +27,13 @@ Module UiThread
         t.Start()
         Return t
     End Function
+
+    ''' <summary>The settings file that the program keeps beside itself (here the runner's folder).</summary>
+    Public ReadOnly Property ConfigFile As String
+        Get
+            Return Path.Combine(Application.StartupPath, "clipfan.cfg")
+        End Get
+    End Property
 
     ''' <summary>Runs body on the UI thread and rethrows what it throws.</summary>
     Public Sub Run(ByVal body As Action)
@@ -37,16 +48,63 @@ Module UiThread
                              done.Set()
                          End Try
                      End Sub)
-            done.Wait()
+            If Not done.Wait(TimeSpan.FromSeconds(60)) Then failure = New TimeoutException("the UI thread did not return")
         End Using
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
-    ''' <summary>The main form, shown (its Load run) on first use.</summary>
+    ''' <summary>The program's default form instances (My.Forms), dialogs included.</summary>
+    Public ReadOnly Property Forms As clipfan.My.MyProject.MyForms
+        Get
+            Return clipfan.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>The main form, shown (its Load run) if it is not yet.</summary>
     Public Function MainForm() As clipfan.main_Renamed
         Dim f As clipfan.main_Renamed = clipfan.My.MyProject.Forms.main_Renamed
         If Not f.Visible Then f.Show()
         Application.DoEvents()
         Return f
+    End Function
+
+    ''' <summary>Closes the main form as 終了 does, without the question, saving the settings.</summary>
+    Public Sub CloseMain()
+        Dim f As clipfan.main_Renamed = clipfan.My.MyProject.Forms.main_Renamed
+        If f.Visible Then
+            clipfan.Module1.endButtonClickFlag = True
+            f.Close()
+            Application.DoEvents()
+        End If
+    End Sub
+
+    ''' <summary>Starts the program anew with text on the clipboard, so that its Load runs again.</summary>
+    Public Function Restart(ByVal clipText As String) As clipfan.main_Renamed
+        CloseMain()
+        Clipboard.SetText(clipText)
+        Return MainForm()
+    End Function
+
+    ''' <summary>
+    ''' Runs action and answers the message box it shows with answer, from a timer tick; returns the
+    ''' box's text, or Nothing when none was shown.
+    ''' </summary>
+    Public Function WithMessageBox(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.OK) As String
+        Dim text As String = Nothing
+        Using t As New System.Windows.Forms.Timer With {.Interval = 50}
+            AddHandler t.Tick, Sub()
+                                   For Each box As Form In Application.OpenForms
+                                       If box.GetType().Name.Contains("MessageBox") Then
+                                           t.Stop()
+                                           text = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+                                           box.DialogResult = answer
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+            action()
+        End Using
+        Return text
     End Function
 End Module
