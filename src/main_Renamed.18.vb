@@ -420,9 +420,9 @@ Partial Friend Class main_Renamed
                         ' example when only skipped blanks remained.
                         If w_txt1 <> "" Then '本文が残っていれば
                             ' A character banned at line end goes back to the front of the
-                            ' remaining text and opens the next line. This can happen twice. The
-                            ' first move needs remaining text and a width above 5, the second a
-                            ' width above 4.
+                            ' remaining text and opens the next line. This can happen twice, and
+                            ' only where the tool breaks the line, never at the line's own end. The
+                            ' first move needs a width above 5, the second a width above 4.
                             If w_linelen > 5 Then
                                 '行末禁則文字は次の行へ送る
                                 If frmSplitLine.chkGyoumatsu.CheckState = System.Windows.Forms.CheckState.Checked And InStr(frmSplitLine.txtGyoumatsuChrs.Text, CStr(w_lastCode.Chars(w_lastCode.Length - 1))) <> 0 Then
@@ -431,7 +431,7 @@ Partial Friend Class main_Renamed
                                 End If
                             End If
                         End If
-                        If w_linelen > 4 And w_lastCode.Length <> 0 Then
+                        If w_linelen > 4 And w_lastCode.Length <> 0 And w_txt1 <> "" Then
                             '行末禁則文字は次の行へ送る
                             If frmSplitLine.chkGyoumatsu.CheckState = System.Windows.Forms.CheckState.Checked And InStr(frmSplitLine.txtGyoumatsuChrs.Text, CStr(w_lastCode.Chars(w_lastCode.Length - 1))) <> 0 Then
                                 w_txt1 = w_lastCode.Chars(w_lastCode.Length - 1) & w_txt1

@@ -68,6 +68,21 @@ Module UiThread
         Return f
     End Function
 
+    ''' <summary>The main form with every option at the default of 設定を初期化する.</summary>
+    Public Function Defaults() As clipfan.main_Renamed
+        Dim f = MainForm()
+        f.initialize()
+        Return f
+    End Function
+
+    ''' <summary>Puts input in the edit box, clicks button and returns what the edit box then holds.</summary>
+    Public Function Convert(ByVal button As Button, ByVal input As String) As String
+        Dim f = MainForm()
+        f.txtEdit.Text = input
+        button.PerformClick()
+        Return f.txtEdit.Text
+    End Function
+
     ''' <summary>Closes the main form as 終了 does, without the question, saving the settings.</summary>
     Public Sub CloseMain()
         Dim f As clipfan.main_Renamed = clipfan.My.MyProject.Forms.main_Renamed
