@@ -141,8 +141,8 @@ Partial Friend Class main_Renamed
 
         ' Tag names are separated by "*", and each tag is wrapped in "*" before the lookup, so
         ' InStr matches whole names only.
-        Dim BlockTag As String = "DIV*/DIV*TITLE*/TITLE*CENTER*/CENTER*HR*UL*/UL*LI*OL*/OL*DL*/DL*DT*DD*MENU*/MENU*TABLE*/TABLE*TD*/TD*TD*/TD*TH*/TH*CAPTION*/CAPTION*"
-        Dim NLTag As String = "P*/P*H1*H2*H3*H4*H5*H6*/H1*/H2*/H3*/H4*/H5*/H6*BLOCKQUOTE*/BLOCKQUOTE*T-PB*"
+        Dim BlockTag As String = "*DIV*/DIV*TITLE*/TITLE*CENTER*/CENTER*HR*UL*/UL*LI*OL*/OL*DL*/DL*DT*DD*MENU*/MENU*TABLE*/TABLE*TD*/TD*TD*/TD*TH*/TH*CAPTION*/CAPTION*"
+        Dim NLTag As String = "*P*/P*H1*H2*H3*H4*H5*H6*/H1*/H2*/H3*/H4*/H5*/H6*BLOCKQUOTE*/BLOCKQUOTE*T-PB*"
 
         Call DisableAllButton()
 
