@@ -147,7 +147,7 @@ Inherits System.Windows.Forms.Form
         frmRomaji.optHepburn.Checked = True
         frmRomaji.optKunrei.Checked = False
         frmRomaji.optWoO.Checked = True
-        frmRomaji.optWoWo.Checked = True
+        frmRomaji.optWoWo.Checked = False
         frmRomaji.optBoin.Checked = True
         frmRomaji.optH.Checked = False
         frmRomaji.optMinus.Checked = False

@@ -88,6 +88,7 @@ Partial Class main_Renamed
             ' with what was already written.
             convtbl = UCase(convtbl)
             vs = UCase(vs)
+            vw = UCase(vw)
             vsp = UCase(vsp)
             a = UCase(a)
             i = UCase(i)
@@ -118,11 +119,14 @@ Partial Class main_Renamed
             ' Lookahead positions past the end become spaces, which match no table entry.
             If il < len_Renamed Then
                 f = Mid(konnum, il + 1, 1)
-                If il < len_Renamed - 2 Then
+                If il < len_Renamed - 1 Then
                     g = Mid(konnum, il + 2, 1)
-                    h = Mid(konnum, il + 3, 1)
                 Else
                     g = " "
+                End If
+                If il < len_Renamed - 2 Then
+                    h = Mid(konnum, il + 3, 1)
+                Else
                     h = " "
                 End If
             Else
@@ -174,7 +178,7 @@ Partial Class main_Renamed
                         convstr = RTrim(Mid(convtbl, (postn - 1) * 3 + 1, 3))
                     Else
                         '長音処理
-                        If kukan = 0 And eat = "ー" And InStr(a, ys, CompareMethod.Binary) > 0 And (k_out <= 1) Then
+                        If kukan = 0 And eat = "ー" And ys <> "" And InStr(a, ys, CompareMethod.Binary) > 0 And (k_out <= 1) Then
 
                             '未出力母音出力
                             If frmRomaji.optBoin.Checked Then growStc.Append(ys)
