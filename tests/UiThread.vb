@@ -79,8 +79,14 @@ Module UiThread
     Public Function Convert(ByVal button As Button, ByVal input As String) As String
         Dim f = MainForm()
         f.txtEdit.Text = input
-        button.PerformClick()
+        Dim shown = WithMessageBox(Sub() button.PerformClick())
+        If shown IsNot Nothing Then Throw New Xunit.Sdk.XunitException("unexpected message: " & shown)
         Return f.txtEdit.Text
+    End Function
+
+    ''' <summary>Lines joined by CRLF, as the program writes them.</summary>
+    Public Function Lines(ByVal ParamArray parts() As String) As String
+        Return String.Join(vbCrLf, parts)
     End Function
 
     ''' <summary>Closes the main form as 終了 does, without the question, saving the settings.</summary>
@@ -101,18 +107,16 @@ Module UiThread
     End Function
 
     ''' <summary>
-    ''' Runs action and answers the message box it shows with answer, from a timer tick; returns the
-    ''' box's text, or Nothing when none was shown.
+    ''' Runs action and, from a timer tick, hands answer the first open form that isModal picks
+    ''' (a modal dialog blocks this thread until answer closes it).
     ''' </summary>
-    Public Function WithMessageBox(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.OK) As String
-        Dim text As String = Nothing
+    Public Sub WithModal(ByVal action As Action, ByVal isModal As Func(Of Form, Boolean), ByVal answer As Action(Of Form))
         Using t As New System.Windows.Forms.Timer With {.Interval = 50}
             AddHandler t.Tick, Sub()
                                    For Each box As Form In Application.OpenForms
-                                       If box.GetType().Name.Contains("MessageBox") Then
+                                       If isModal(box) Then
                                            t.Stop()
-                                           text = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
-                                           box.DialogResult = answer
+                                           answer(box)
                                            Exit For
                                        End If
                                    Next
@@ -120,6 +124,25 @@ Module UiThread
             t.Start()
             action()
         End Using
+    End Sub
+
+    ''' <summary>Runs action, answers its message box with answer and returns the box's text (Nothing when none was shown).</summary>
+    Public Function WithMessageBox(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.OK) As String
+        Dim text As String = Nothing
+        WithModal(action, Function(box) box.GetType().Name.Contains("MessageBox"),
+                  Sub(box)
+                      text = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+                      box.DialogResult = answer
+                  End Sub)
         Return text
     End Function
+
+    ''' <summary>Runs action and types path into the file dialog that it opens, then presses Save or Open.</summary>
+    Public Sub WithFileDialog(ByVal action As Action, ByVal path As String)
+        WithModal(action, Function(box) box.GetType().Name = "DialogForm",
+                  Sub(box)
+                      box.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.Contains("*.usr")).Text = path
+                      box.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+                  End Sub)
+    End Sub
 End Module
