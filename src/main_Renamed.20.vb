@@ -20,7 +20,7 @@ Partial Friend Class main_Renamed
 		Me.Text = titleText & " <処理中>"
 		System.Windows.Forms.Application.DoEvents()
 		
-		frmAddNumber.Hide()
+		frmRuby.Hide()
 		
 		Call DisableAllButton()
 		

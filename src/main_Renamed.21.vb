@@ -22,7 +22,7 @@ Partial Friend Class main_Renamed
 		Me.Text = titleText & " " & "<処理中>"
 		System.Windows.Forms.Application.DoEvents()
 
-		frmReplaceString.Hide()
+		frmDelKakko.Hide()
 		DisableAllButton()
 		
 		If editEnable = 1 Then
@@ -197,7 +197,7 @@ Partial Friend Class main_Renamed
 		Me.Text = titleText & " " & "<処理中>"
 		System.Windows.Forms.Application.DoEvents()
 
-		frmEqualLineLength.Hide()
+		frmWakukakoi.Hide()
 		DisableAllButton()
 		
 		'行末の空白埋めに使う文字

@@ -219,7 +219,7 @@ Partial Friend Class main_Renamed
 		Me.Text = titleText & " <処理中>"
 		System.Windows.Forms.Application.DoEvents()
 		
-		frmInsLine.Hide()
+		frmDelChr.Hide()
 		Call DisableAllButton()
 		
 		If editEnable = 1 Then

@@ -272,7 +272,7 @@ Partial Friend Class main_Renamed
 
 		Text = titleText & " <処理中>"
 		System.Windows.Forms.Application.DoEvents()
-		frmInsLine.Hide()
+		frmInsChr.Hide()
 
 		DisableAllButton()
 

@@ -13,7 +13,7 @@ Partial Friend Class main_Renamed
 		' DoEvents lets the new title paint before the loop below holds the UI thread.
 		Me.Text = titleText & " <処理中>"
 		System.Windows.Forms.Application.DoEvents()
-		frmUpperLower.Hide()
+		frmSelectChr.Hide()
 		' Every early exit below must call RecoverAllButton, or the buttons disabled here stay
 		' disabled.
 		DisableAllButton()

@@ -15,7 +15,7 @@ Partial Friend Class main_Renamed
 		Me.Text = titleText & " <処理中>"
 		System.Windows.Forms.Application.DoEvents()
 		
-		frmUpperLower.Hide()
+		frmQKanji.Hide()
 		
 		DisableAllButton()
 		

@@ -17,6 +17,23 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub AConversionButtonHidesItsOwnDialog()
+        Run(Sub()
+                Dim f = Defaults()
+                Dim pairs As New Dictionary(Of Button, Form) From {
+                    {f.cmdRuby, Forms.frmRuby}, {f.cmdDelKakko, Forms.frmDelKakko}, {f.cmdWakukakoi, Forms.frmWakukakoi},
+                    {f.cmdDelChr, Forms.frmDelChr}, {f.cmdInsChr, Forms.frmInsChr}, {f.cmdSelectChr, Forms.frmSelectChr},
+                    {f.cmdQKanji, Forms.frmQKanji}}
+                For Each pair In pairs
+                    pair.Value.Show()
+                    f.txtEdit.Text = "abc"
+                    WithMessageBox(Sub() pair.Key.PerformClick())
+                    Assert.False(pair.Value.Visible, pair.Key.Text)
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub UserSettingsFileSavesAndLoadsTheOptions()
         Run(Sub()
                 Dim f = Defaults()
