@@ -287,8 +287,7 @@ Partial Friend Class main_Renamed
             Do While Hani <= EndItem
 
                 If Flag = 0 Then
-                    ' Here only the bare opening tag with no attributes is matched.
-                    Ichi = InStr(sHird, UCase(NowText), "<SCRIPT>")
+                    Ichi = InStr(sHird, UCase(NowText), "<SCRIPT")
                     If Ichi = 0 Then
                         .Append(Mid(NowText, sHird))
                         Exit Do

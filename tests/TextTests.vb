@@ -106,11 +106,13 @@ Public Class TextTests
     End Sub
 
     <Fact>
-    Public Sub HtmlTagsGiveLineBreaksForBlocksAndParagraphs()
+    Public Sub HtmlTagsGiveLineBreaksAndScriptsGoWithTheirBody()
         Run(Sub()
                 Dim f = Defaults()
                 Assert.Equal("Para one." & vbCrLf & vbCrLf & "Para two." & vbCrLf & "Line two.", Convert(f.cmdHTML, "<P>Para one.<P>Para two.<BR>Line two."))
                 Assert.Equal(Lines("abc", "def", "ghi", "jkl"), Convert(f.cmdHTML, "<div>abc</div>def<div>ghi</div>jkl"))
+                ' A script tag with attributes goes with its body, as a bare one does.
+                Assert.Equal("本文", Convert(f.cmdHTML, "<script type=""text/javascript"">var x = ""<b>"";</script>本文"))
             End Sub)
     End Sub
 
