@@ -633,6 +633,7 @@ Partial Friend Class main_Renamed
             Next
             If firstFlag = 1 Then
                 myStringBuilder.Append(KanjiStr(currentString))
+                If Kigou = "," Or Kigou = "，" Then myStringBuilder.Append(Kigou)
             End If
             myStringBuilder.Append(vbCrLf)
         Loop

@@ -53,6 +53,17 @@ Public Class TextTests
     End Sub
 
     <Fact>
+    Public Sub KansuujiReadingTakesCommasInsideANumberAndKeepsOneAfterIt()
+        Run(Sub()
+                Dim f = Defaults()
+                Forms.frmKansuuji.optKansuuji2.Checked = True
+                Assert.Equal("千円", Convert(f.cmdKansuuji, "1,000円"))
+                ' A comma that ends a number stays, at the end of a line too.
+                Assert.Equal(Lines("五,", "六，x"), Convert(f.cmdKansuuji, Lines("5,", "6，x")))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TabConvertTurnsTabsIntoSpaces()
         Run(Sub() Assert.Equal("ab      c", Convert(Defaults().cmdTABConvert, "ab" & vbTab & "c")))
     End Sub
