@@ -118,7 +118,8 @@ Friend Class frmDelString
 	Private Sub txtDelNumberX_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtDelNumberX.KeyPress
 		' A result of 0 from fNumericInput means reject. Handled then drops the key so nothing is
 		' typed.
-		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		Dim KeyAscii As Short = 0
+		If AscW(eventArgs.KeyChar) < 128 Then KeyAscii = AscW(eventArgs.KeyChar)
         KeyAscii = fNumericInput(KeyAscii)
 		eventArgs.KeyChar = Chr(KeyAscii)
 		If KeyAscii = 0 Then
@@ -129,7 +130,8 @@ Friend Class frmDelString
 	'---------------------------------------------------------------
 	' 入力制限(数値のみ)
 	Private Sub txtDelNumber_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtDelNumber.KeyPress
-		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		Dim KeyAscii As Short = 0
+		If AscW(eventArgs.KeyChar) < 128 Then KeyAscii = AscW(eventArgs.KeyChar)
 		KeyAscii = fNumericInput(KeyAscii)
 		eventArgs.KeyChar = Chr(KeyAscii)
 		If KeyAscii = 0 Then
