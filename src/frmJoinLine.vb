@@ -14,7 +14,7 @@ Friend Class frmJoinLine
 			chkBlancHan.Enabled = True
 			chkBlancTab.Enabled = True
 			chkOtherChrs.Enabled = True
-			txtOtherChrs.Enabled = True
+			txtOtherChrs.Enabled = (chkOtherChrs.CheckState = System.Windows.Forms.CheckState.Checked)
 		Else
 			chkBlanc.Enabled = False
 			chkBlancHan.Enabled = False
