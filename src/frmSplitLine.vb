@@ -62,11 +62,11 @@ Friend Class frmSplitLine
             chkDelTopSpace.Enabled = True
             chkGyoutou.Enabled = True
             chkGyoumatsu.Enabled = True
-            txtGyoutouChrs.Enabled = True
-            optGyoutou1.Enabled = True
-            optGyoutou2.Enabled = True
-            txtGyoumatsuChrs.Enabled = True
-            fraGyoutou.Enabled = True
+            txtGyoutouChrs.Enabled = (chkGyoutou.CheckState = System.Windows.Forms.CheckState.Checked)
+            optGyoutou1.Enabled = (chkGyoutou.CheckState = System.Windows.Forms.CheckState.Checked)
+            optGyoutou2.Enabled = (chkGyoutou.CheckState = System.Windows.Forms.CheckState.Checked)
+            txtGyoumatsuChrs.Enabled = (chkGyoumatsu.CheckState = System.Windows.Forms.CheckState.Checked)
+            fraGyoutou.Enabled = (chkGyoutou.CheckState = System.Windows.Forms.CheckState.Checked)
         End If
     End Sub
 
