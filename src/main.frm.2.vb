@@ -445,7 +445,7 @@ Partial Friend Class main_Renamed
 	
 	Private Sub cmdDelNulLine_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDelNulLine.Click
 		Dim i, nPos, outputlen, oPos, nCount As Integer
-		Dim maxCount, nulCount As Short
+		Dim maxCount As Double, nulCount As Short
 		Dim outputText, inputText As String
 		Dim sourceText As String
 		Dim newString As String

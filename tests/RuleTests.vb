@@ -24,6 +24,9 @@ Public Class RuleTests
                 Assert.Contains("区切り文字が設定されていません", Refused(f.cmdUnique, Lines("a", "a")))
                 Forms.frmSplitLine.txtColumn.Text = "0"
                 Assert.Contains("1～9999の数値", Refused(f.cmdSplitLine, "abc"))
+                ' A pasted number too large for a Short gets the same warning.
+                Forms.frmDelNulLine.txtNulLineMax.Text = "9E99"
+                Assert.Contains("0～9999の数値", Refused(f.cmdDelNulLine, "a"))
             End Sub)
     End Sub
 
