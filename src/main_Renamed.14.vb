@@ -26,6 +26,7 @@ Partial Friend Class main_Renamed
 		' The file number comes from FreeFile and must be closed on every exit path. The version
 		' refusal, success and both error branches each call FileClose.
 		FileOpen(myNumber, optionFile, OpenMode.Input)
+		On Error GoTo loadError
 		readData = LineInput(myNumber)
 		' Takes the four characters after "Ver" on the first line. With "Clipfan Ver3.30", InStr
 		' returns 9, so Mid starts at 12 and yields "3.30". If "Ver" is absent, InStr returns 0
@@ -39,17 +40,16 @@ Partial Friend Class main_Renamed
 		If strVer < "2.40" Then
 			VB.Beep()
 			Call MessageBox.Show("バージョンが異なるため、" & vbCrLf & "この設定保存ファイルは利用できません　　", "Clipfan", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
-			' Closes the file before leaving, since the error handler is not yet active on this
-			' path.
+			' Closes the file before leaving, since this path does not go through the error
+			' handler.
 			FileClose(myNumber)
 			Exit Sub
 		End If
 		
 		' From here on, any failed conversion (CShort or CBool on unexpected text, CInt on a
 		' non-number) or a read past the end of the file jumps to loadError. Controls already
-		' filled before the failure keep their new values. A missing file at FileOpen, or an empty
-		' file at the first LineInput, raises before this handler is set up and goes to the
-		' caller.
+		' filled before the failure keep their new values. A missing file at FileOpen raises
+		' before this handler is set up and goes to the caller.
 		On Error GoTo loadError
 		
 		readData = LineInput(myNumber)

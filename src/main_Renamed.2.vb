@@ -27,7 +27,7 @@ Partial Friend Class main_Renamed
 			Try
 				Call LoadOption()
 			Catch ex As Exception
-				' 空または読めない設定ファイルでも起動は続ける（初期値のまま）
+				' 読めない設定ファイルでも起動は続ける（初期値のまま）
 				FileClose()
 			End Try
 		End If

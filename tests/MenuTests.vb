@@ -45,6 +45,9 @@ Public Class MenuTests
                 Forms.frmSplitLine.txtColumn.Text = "20"
                 WithFileDialog(Sub() f.mnuLoadUser1.PerformClick(), userFile)
                 Assert.Equal("55", Forms.frmSplitLine.txtColumn.Text)
+                File.WriteAllText(userFile, "")
+                Dim text = WithMessageBox(Sub() WithFileDialog(Sub() f.mnuLoadUser1.PerformClick(), userFile))
+                Assert.Contains("読み込みを中断します", text)
             End Sub)
     End Sub
 
