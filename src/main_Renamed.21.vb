@@ -399,6 +399,17 @@ Partial Friend Class main_Renamed
 				garbageFlag = 1									'最終行が改行で終わっていない
 			End If
 			
+			'タブを空白に展開してから幅を数える
+			Dim expandedLine As String = ""
+			For i = 1 To Len(oneLine)
+				If Mid(oneLine, i, 1) = VB.vbTab Then
+					expandedLine = expandedLine & Space(8 - (fCountStringBytes(expandedLine) Mod 8))
+				Else
+					expandedLine = expandedLine & Mid(oneLine, i, 1)
+				End If
+			Next
+			oneLine = expandedLine
+			
 			writeLine = newLength - fCountStringBytes(LeftSideChar) - fCountStringBytes(rightSideChar) - fCountStringBytes(oneLine)		'行末にスペースを入れる数を計算
 			oneLine = LeftSideChar & oneLine
 			

@@ -86,7 +86,11 @@ Public Class LineTests
 
     <Fact>
     Public Sub WakukakoiDrawsAFrame()
-        Run(Sub() Assert.Equal(Lines("┌─┐", "│ab│", "└─┘"), Convert(Defaults().cmdWakukakoi, "ab")))
+        Run(Sub()
+                Assert.Equal(Lines("┌─┐", "│ab│", "└─┘"), Convert(Defaults().cmdWakukakoi, "ab"))
+                ' A tab is written out as the spaces that the width was counted with.
+                Assert.Equal(Lines("┌─────┐", "│a       b │", "└─────┘"), Convert(Defaults().cmdWakukakoi, "a" & vbTab & "b"))
+            End Sub)
     End Sub
 
     <Fact>
