@@ -164,8 +164,8 @@ Partial Friend Class main_Renamed
                 ' characters. The trailing "≡" in the key makes a match start on an entry, so
                 ' "chi" found at 5 gives (5-1)/4*2+1 = 3, the second kana pair.
                 inputLetters = RTrim(Mid(kranaLine, (xPos - 1) / 4 * 2 + 1, 2))
-                ' inputBuffer1 holds the last romaji letter consumed; the "h" long-vowel rule and
-                ' the apostrophe rule read it as the previous letter.
+                ' inputBuffer1 holds the last romaji letter consumed; the apostrophe rule after n
+                ' or h reads it as the previous letter.
                 inputBuffer1 = inputLetter3
                 ' Next adds one more, so the loop resumes after the last letter consumed.
                 execCount = execCount + 2
@@ -241,7 +241,7 @@ Partial Friend Class main_Renamed
                             End If
                         End If
                         'h⇔ー
-                        If InStr(vowels, LCase(inputBuffer1)) <> 0 And LCase(inputLetter1) = "h" And InStr(vowels, LCase(inputLetter2)) = 0 Then
+                        If execCount > 1 AndAlso InStr(vowels, LCase(Mid(inputLine, execCount - 1, 1))) <> 0 And LCase(inputLetter1) = "h" And InStr(vowels, LCase(inputLetter2)) = 0 Then
                             inputBuffer1 = inputLetter1
                             outputBuilder.Append("ー")
                             GoTo ContinueHere
@@ -254,7 +254,7 @@ Partial Friend Class main_Renamed
                             End If
                             ' After a vowel the apostrophe becomes small tsu; any other apostrophe
                             ' falls through and is copied unchanged.
-                            If InStr("aiueo", LCase(inputBuffer1)) > 0 Then
+                            If execCount > 1 AndAlso InStr("aiueo", LCase(Mid(inputLine, execCount - 1, 1))) > 0 Then
                                 inputBuffer1 = inputLetter1
                                 outputBuilder.Append(s)
                                 GoTo ContinueHere

@@ -42,6 +42,10 @@ Public Class TextTests
                 Assert.True(f.cmdRomaji.Enabled)
                 ' A three-kana sequence at the very end of the text.
                 Assert.Equal("va va", Convert(f.cmdRomaji, "ウ゛ァ ウ゛ァ"))
+                ' Back to kana, an apostrophe or h stays as it is when no vowel stands just before it.
+                Forms.frmRomaji.optFromRomaji.Checked = True
+                Assert.Equal("'た かった h.", Convert(f.cmdRomaji, "'ta ka'ta h."))
+                Forms.frmRomaji.optToRomaji.Checked = True
                 Forms.frmRomaji.optUpper.Checked = True
                 Assert.Equal("VA", Convert(f.cmdRomaji, "ウ゛ァ"))
             End Sub)
