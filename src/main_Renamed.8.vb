@@ -129,11 +129,15 @@ Partial Friend Class main_Renamed
 		Dim BiA As New System.Text.StringBuilder
 		
 		
-		' Mid takes one UTF-16 unit, so a surrogate-pair character is tested and decorated as two
-		' separate halves. Empty text skips the loop and writes back an empty string.
+		' Mid takes one UTF-16 unit, so a surrogate pair is joined into one character before it is
+		' tested and decorated. Empty text skips the loop and writes back an empty string.
 		For i = 1 To Len(TempText)
 			
 			A = Mid(TempText, i, 1)
+			If Char.IsHighSurrogate(A, 0) AndAlso i < Len(TempText) AndAlso Char.IsLowSurrogate(TempText, i) Then
+				A = Mid(TempText, i, 2)
+				i = i + 1
+			End If
 			TempTextH = A
 			
 			If frmSelectChr.chkReplace.CheckState = CheckState.Checked Then
@@ -260,7 +264,7 @@ Partial Friend Class main_Renamed
 				
 				If frmSelectChr.chkZenAll.CheckState = CheckState.Checked Then
 					
-					If Module1.fCountStringBytes(A) = 2 Then
+					If Module1.fCountStringBytes(A) >= 2 Then
 						B = TempTextH
 					End If
 					

@@ -137,6 +137,13 @@ Public Class TextTests
                 Dim f = Defaults()
                 Forms.frmSelectChr.chkHanNumber.Checked = True
                 Assert.Equal("abc", Convert(f.cmdSelectChr, "a1b2c3"))
+                ' A character beyond the BMP counts as one full-width character and takes the prefix whole.
+                Dim yoshi = Char.ConvertFromUtf32(&H20BB7)
+                Forms.frmSelectChr.chkZenAll.Checked = True
+                Forms.frmSelectChr.chkReplace.Checked = False
+                Forms.frmSelectChr.chkPre.Checked = True
+                Forms.frmSelectChr.txtPre.Text = "["
+                Assert.Equal("a[" & yoshi, Convert(f.cmdSelectChr, "a" & yoshi))
             End Sub)
     End Sub
 
