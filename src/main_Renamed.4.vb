@@ -302,8 +302,8 @@ Partial Friend Class main_Renamed
 	End Sub
 	
 	Private Sub cmdDelLine_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDelLine.Click
-		Dim delStep As Short
-		Dim delNum As Short
+		Dim delStep As Double
+		Dim delNum As Double
 		Dim tmpText As String
 		Dim newStr As New System.Text.StringBuilder
 		Dim tmpStart As Integer
@@ -549,7 +549,7 @@ Partial Friend Class main_Renamed
 	End Sub
 	
 	Private Sub DelStringNumber()
-		Dim delLeng As Short
+		Dim delLeng As Double
 		Dim tmpText As String
 		Dim newStr As New System.Text.StringBuilder
 		Dim tmpItem As String
@@ -639,7 +639,7 @@ Partial Friend Class main_Renamed
 	End Sub
 	
 	Private Sub cmdDupLine_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDupLine.Click
-		Dim dupNum As Short
+		Dim dupNum As Double
 		Dim i As Integer
 		Dim tmpText As String
 		Dim newStr As New System.Text.StringBuilder
@@ -707,7 +707,7 @@ Partial Friend Class main_Renamed
 	End Sub
 	
 	Private Sub cmdDupString_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDupString.Click
-		Dim dupNum As Integer
+		Dim dupNum As Double
 		Dim i As Integer
 		Dim tmpText As String
 		Dim newStr As New System.Text.StringBuilder

@@ -277,7 +277,7 @@ Partial Friend Class main_Renamed
 		DisableAllButton()
 
 		Dim y, StepChangeChar As String
-		Dim intStepNum As Short
+		Dim intStepNum As Double
 
 		Dim first, LF As Integer
 		Dim LastLineNothing As Short
@@ -371,7 +371,7 @@ Partial Friend Class main_Renamed
 		Dim i As Integer
 		Dim InsertChangeChar As String
 		Dim LineLength As Integer
-		Dim intStepNum, intInsertNum, intLine As Short
+		Dim intStepNum, intInsertNum As Double, intLine As Short
 
 		Dim first, LF As Integer
 		Dim LastLineNothing As Short
