@@ -9,7 +9,8 @@ Friend Class frmAddNumber
 	End Sub
 	
 	Private Sub txtAddNumber_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtAddNumber.KeyPress
-		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		Dim KeyAscii As Short = 0
+		If AscW(eventArgs.KeyChar) < 128 Then KeyAscii = AscW(eventArgs.KeyChar)
 		KeyAscii = fNumericInput(KeyAscii)
 		eventArgs.KeyChar = Chr(KeyAscii)
 		' Zero means rejected; Handled drops the key.
@@ -35,7 +36,8 @@ Friend Class frmAddNumber
 	End Function
 	
 	Private Sub txtNumberFormat_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtNumberFormat.KeyPress
-		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		Dim KeyAscii As Short = 0
+		If AscW(eventArgs.KeyChar) < 128 Then KeyAscii = AscW(eventArgs.KeyChar)
 		KeyAscii = fNumericInput(KeyAscii)
 		eventArgs.KeyChar = Chr(KeyAscii)
 		If KeyAscii = 0 Then
@@ -44,7 +46,8 @@ Friend Class frmAddNumber
 	End Sub
 	
 	Private Sub txtStepNumber_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtStepNumber.KeyPress
-		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		Dim KeyAscii As Short = 0
+		If AscW(eventArgs.KeyChar) < 128 Then KeyAscii = AscW(eventArgs.KeyChar)
 		KeyAscii = fNumericInput(KeyAscii)
 		eventArgs.KeyChar = Chr(KeyAscii)
 		If KeyAscii = 0 Then

@@ -9,7 +9,8 @@ Friend Class frmDelChr
 
 
     Private Sub txtDelNum_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtDelNum.KeyPress
-        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+        Dim KeyAscii As Short = 0
+        If AscW(eventArgs.KeyChar) < 128 Then KeyAscii = AscW(eventArgs.KeyChar)
         KeyAscii = fNumericInput(KeyAscii)
         eventArgs.KeyChar = Chr(KeyAscii)
         ' Zero marks the key handled so it never reaches the box.
@@ -19,7 +20,8 @@ Friend Class frmDelChr
     End Sub
 
     Private Sub txtDelStep_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtDelStep.KeyPress
-        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+        Dim KeyAscii As Short = 0
+        If AscW(eventArgs.KeyChar) < 128 Then KeyAscii = AscW(eventArgs.KeyChar)
         KeyAscii = fNumericInput(KeyAscii)
         eventArgs.KeyChar = Chr(KeyAscii)
         If KeyAscii = 0 Then

@@ -11,7 +11,8 @@ Friend Class frmDelLine
     End Sub
 
     Private Sub txtDelNum_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtDelNum.KeyPress
-        Dim KeyCode As Short = CShort(Asc(eventArgs.KeyChar))
+        Dim KeyCode As Short = 0
+        If AscW(eventArgs.KeyChar) < 128 Then KeyCode = AscW(eventArgs.KeyChar)
         KeyCode = fNumericInput(KeyCode)
         eventArgs.KeyChar = Chr(KeyCode)
         ' Zero means the key was rejected; Handled stops it reaching the box.
@@ -21,7 +22,8 @@ Friend Class frmDelLine
     End Sub
 
     Private Sub txtDelStep_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtDelStep.KeyPress
-        Dim KeyCode As Short = CShort(Asc(eventArgs.KeyChar))
+        Dim KeyCode As Short = 0
+        If AscW(eventArgs.KeyChar) < 128 Then KeyCode = AscW(eventArgs.KeyChar)
         KeyCode = fNumericInput(KeyCode)
         eventArgs.KeyChar = Chr(KeyCode)
         If KeyCode = 0 Then

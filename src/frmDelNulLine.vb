@@ -10,7 +10,8 @@ Friend Class frmDelNulLine
 	
 	
 	Private Sub txtNulLineMax_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtNulLineMax.KeyPress
-		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		Dim KeyAscii As Short = 0
+		If AscW(eventArgs.KeyChar) < 128 Then KeyAscii = AscW(eventArgs.KeyChar)
 		KeyAscii = fNumericInput(KeyAscii)
 		eventArgs.KeyChar = Chr(KeyAscii)
 		If KeyAscii = 0 Then

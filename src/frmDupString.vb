@@ -11,7 +11,8 @@ Friend Class frmDupString
     End Sub
 
     Private Sub txtDupNumber_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtDupNumber.KeyPress
-        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+        Dim KeyAscii As Short = 0
+        If AscW(eventArgs.KeyChar) < 128 Then KeyAscii = AscW(eventArgs.KeyChar)
         KeyAscii = fNumericInput(KeyAscii)
         eventArgs.KeyChar = Chr(KeyAscii)
         ' A zero result marks a rejected key, and Handled drops it. Control codes such as

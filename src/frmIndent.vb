@@ -9,7 +9,8 @@ Friend Class frmIndent
 	End Sub
 	
 	Private Sub txtIndentNum_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtIndentNum.KeyPress
-		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		Dim KeyAscii As Short = 0
+		If AscW(eventArgs.KeyChar) < 128 Then KeyAscii = AscW(eventArgs.KeyChar)
 		KeyAscii = fNumericInput(KeyAscii)
 		eventArgs.KeyChar = Chr(KeyAscii)
 		' Zero marks a rejected key; Handled keeps it out of the box.

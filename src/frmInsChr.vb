@@ -11,7 +11,8 @@ Friend Class frmInsChr
 	'数値入力時に呼び出される関数
 	
 	Private Sub txtInsStep_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtInsStep.KeyPress
-		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		Dim KeyAscii As Short = 0
+		If AscW(eventArgs.KeyChar) < 128 Then KeyAscii = AscW(eventArgs.KeyChar)
 		KeyAscii = fNumericInput(KeyAscii)
 		eventArgs.KeyChar = Chr(KeyAscii)
 		' A result of 0 marks the key as handled, so the text box never receives it.

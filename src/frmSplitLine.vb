@@ -71,7 +71,8 @@ Friend Class frmSplitLine
     End Sub
 
     Private Sub txtColumn_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtColumn.KeyPress
-        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+        Dim KeyAscii As Short = 0
+        If AscW(eventArgs.KeyChar) < 128 Then KeyAscii = AscW(eventArgs.KeyChar)
         KeyAscii = fNumericInput(KeyAscii)
         eventArgs.KeyChar = Chr(KeyAscii)
         ' A returned 0 means the key is rejected, so marking it handled keeps it out of the box.
