@@ -27,7 +27,7 @@ Partial Friend Class main_Renamed
 		Dim TempTextH As String
 		Dim TempTextR As String
 		Dim TempTextP As String
-		Dim TempTextPre As String
+		Dim TempTextPost As String
 		
 		Dim Jouyou_1 As String
 		Dim Jinmei As String
@@ -180,17 +180,17 @@ Partial Friend Class main_Renamed
 			
 			If frmSelectChr.chkPost.CheckState = CheckState.Checked Then
 				
-				TempTextPre = frmSelectChr.txtPost.Text
+				TempTextPost = frmSelectChr.txtPost.Text
 				If frmSelectChr.chkPostMetacharacter.CheckState = CheckState.Checked Then
 					
-					TempTextPre = Replace(TempTextPre, "\\", "≡‡≡")
-					TempTextPre = Replace(TempTextPre, "\n", vbCrLf)
-					TempTextPre = Replace(TempTextPre, "\t", vbTab)
-					TempTextPre = Replace(TempTextPre, "≡‡≡", "\")
+					TempTextPost = Replace(TempTextPost, "\\", "≡‡≡")
+					TempTextPost = Replace(TempTextPost, "\n", vbCrLf)
+					TempTextPost = Replace(TempTextPost, "\t", vbTab)
+					TempTextPost = Replace(TempTextPost, "≡‡≡", "\")
 					
 				End If
 				
-				TempTextH = TempTextH & TempTextPre
+				TempTextH = TempTextH & TempTextPost
 				
 			End If
 			
