@@ -201,7 +201,7 @@ Partial Friend Class main_Renamed
 		DisableAllButton()
 		
 		'行末の空白埋めに使う文字
-		Dim kanma, bottomLineChar, bottomLeftChar, bottomRightChar, topLineChar, topLeftChar As String
+		Dim padChar, bottomLineChar, bottomLeftChar, bottomRightChar, topLineChar, topLeftChar As String
 		Dim topRightChar, LeftSideChar, rightSideChar As String
 		
 		Dim newText As String
@@ -211,7 +211,7 @@ Partial Friend Class main_Renamed
 			newText = clipBoardText
 		End If
 		
-		kanma = " "
+		padChar = " "
 		
 		If frmWakukakoi.optThin.Checked Then
 			topLeftChar = "┌"
@@ -415,7 +415,7 @@ Partial Friend Class main_Renamed
 			
 			' No padding when the line already fills or exceeds the frame width.
 			If writeLine > 0 Then
-				oneLine = oneLine & New String(CType(kanma, Char), writeLine)
+				oneLine = oneLine & New String(CType(padChar, Char), writeLine)
 			End If
 			
 			oneLine = oneLine & rightSideChar
