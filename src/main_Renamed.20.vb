@@ -12,7 +12,6 @@ Partial Friend Class main_Renamed
 		' Besides hiragana, this set holds katakana, full-width Latin letters, some marks, spaces
 		' and tab. Ruby text counts as a reading only if every character is in it.
 		Const hiragana As String = "ぁあぃいぅうぇえぉおかがきぎくぐけげこごさざしじすずせぜそぞただちぢっつづてでとどなにぬねのはばぱひびぴふぶぷへべぺほぼぽまみむめもゃやゅゆょよらりるれろゎわゐゑをん" & "ァアィイゥウェエォオカガキギクグケゲコゴサザシジスズセゼソゾタダチヂッツヅテデトドナニヌネノハバパヒビピフブプヘベペホボポマミムメモャヤュユョヨラリルレロヮワヰヱヲンヴ" & "ａｂｃｄｅｆｇｈｉｊｋｌｍｎｏｐｑｒｓｔｕｖｗｘｙｚ" & "ＡＢＣＤＥＦＧＨＩＪＫＬＭＮＯＰＱＲＳＴＵＶＷＸＹＺ" & "ー・ヽヾゝゞ丶／″＼　 " & vbTab
-		Dim hitui As Integer
 		Dim hostText As String
 		Dim dummyString As String
 		' Each line goes through the enabled passes in a fixed order, so each pass sees what the
@@ -31,18 +30,6 @@ Partial Friend Class main_Renamed
 		End If
 		
 		Dim tempString As New System.Text.StringBuilder
-		Dim stringCounter As Integer
-		Dim stringFillChar As String
-		Dim stringFormatWidth As Integer
-		
-		stringCounter = Val(frmAddNumber.txtAddNumber.Text)
-		hitui = Val(frmAddNumber.txtStepNumber.Text)
-		stringFormatWidth = Val(frmAddNumber.txtNumberFormat.Text)
-		If frmAddNumber.optFillSpace.Checked = True Then
-			stringFillChar = New String(" ", stringFormatWidth)
-		Else
-			stringFillChar = New String("0", stringFormatWidth)
-		End If
 		
 		Dim in_text_end As Short = 0
 		Dim start_point As Integer = 1
