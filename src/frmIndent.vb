@@ -23,7 +23,7 @@ Friend Class frmIndent
 		
 		Select Case intKeyCode
 			' Control keys such as backspace pass, as do digits; every other key becomes 0.
-			Case 0 To Asc(Chr(31)), 48 To 57
+			Case 0 To 31, 48 To 57
 				fNumericInput = intKeyCode
 			Case Else
 				fNumericInput = 0
