@@ -292,7 +292,6 @@ Partial Friend Class main_Renamed
 		Dim writeLine As Integer
 		
 		' 1.  最長行をさがす -------------------------------------------------
-		Dim i As Integer								'ループカウンタ
 		
 		'改行が有る限り下を繰り返し
 		
@@ -309,26 +308,8 @@ Partial Friend Class main_Renamed
 				garbageFlag = 1
 			End If
 			
-			writeLine = Len(oneLine)				'oneLineの長さ
-			
 			Dim oneLineChar As String				'タブを空白に展開したoneLine
-			oneLineChar = ""
-			Dim temp As String						'一時文字列
-			
-			'一行ずつ先頭から調べる
-			
-			i = 1
-			While i <= writeLine
-				temp = Mid(oneLine, i, 1)			'一文字ずつ取り出す
-				If temp = VB.vbTab Then
-					' Pads to the next multiple of 8 counted units. A count of 2 adds 6 spaces,
-					' and an exact multiple adds a full 8.
-					oneLineChar = oneLineChar & Space(8 - (fCountStringBytes(oneLineChar) Mod 8))
-				Else
-					oneLineChar = oneLineChar & temp
-				End If
-				i = i + 1
-			End While
+			oneLineChar = fExpandTab(oneLine)
 			
 			If fCountStringBytes(oneLineChar) > maxLength Then
 				maxLength = fCountStringBytes(oneLineChar)
@@ -400,15 +381,7 @@ Partial Friend Class main_Renamed
 			End If
 			
 			'タブを空白に展開してから幅を数える
-			Dim expandedLine As String = ""
-			For i = 1 To Len(oneLine)
-				If Mid(oneLine, i, 1) = VB.vbTab Then
-					expandedLine = expandedLine & Space(8 - (fCountStringBytes(expandedLine) Mod 8))
-				Else
-					expandedLine = expandedLine & Mid(oneLine, i, 1)
-				End If
-			Next
-			oneLine = expandedLine
+			oneLine = fExpandTab(oneLine)
 			
 			writeLine = newLength - fCountStringBytes(LeftSideChar) - fCountStringBytes(rightSideChar) - fCountStringBytes(oneLine)		'行末にスペースを入れる数を計算
 			oneLine = LeftSideChar & oneLine
@@ -445,6 +418,29 @@ Partial Friend Class main_Renamed
 		ChangeButtonColor(30)
 
 	End Sub
+	
+	' タブを8桁単位の空白に展開する
+	Private Function fExpandTab(ByVal oneLine As String) As String
+		Dim oneLineChar As String = ""
+		Dim temp As String						'一時文字列
+		Dim i As Integer
+		
+		'一行ずつ先頭から調べる
+		
+		i = 1
+		While i <= Len(oneLine)
+			temp = Mid(oneLine, i, 1)			'一文字ずつ取り出す
+			If temp = VB.vbTab Then
+				' Pads to the next multiple of 8 counted units. A count of 2 adds 6 spaces,
+				' and an exact multiple adds a full 8.
+				oneLineChar = oneLineChar & Space(8 - (fCountStringBytes(oneLineChar) Mod 8))
+			Else
+				oneLineChar = oneLineChar & temp
+			End If
+			i = i + 1
+		End While
+		fExpandTab = oneLineChar
+	End Function
 	
 	Private Sub 前回使用したボタンの色BToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 前回使用したボタンの色BToolStripMenuItem.Click
 		If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
