@@ -97,6 +97,8 @@ Partial Friend Class main_Renamed
 				LastLineNothing = 1
 			End If
 
+			' The longest line was measured with its tabs expanded, so each line is written so too.
+			lineStr = fExpandTab(lineStr)
 			intLineLen = intMaxLength - fCountStringBytes(lineStr)
 			If intLineLen > 0 Then
 				If frmEqualLineLength.optLeft.Checked Then

@@ -100,7 +100,12 @@ Public Class LineTests
 
     <Fact>
     Public Sub EqualLineLengthAlignsToTheRight()
-        Run(Sub() Assert.Equal(Lines("  a", "abc"), Convert(Defaults().cmdEqualLineLength, Lines("a", "abc"))))
+        Run(Sub()
+                Dim f = Defaults()
+                Assert.Equal(Lines("  a", "abc"), Convert(f.cmdEqualLineLength, Lines("a", "abc")))
+                ' A tab counts as far as the next multiple of 8, and is written as those spaces.
+                Assert.Equal(Lines("   a       b", "abcdefghijkl"), Convert(f.cmdEqualLineLength, Lines("a" & vbTab & "b", "abcdefghijkl")))
+            End Sub)
     End Sub
 
     <Fact>
