@@ -206,8 +206,8 @@ Partial Friend Class main_Renamed
 	
 	Private Sub cmdDelChr_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDelChr.Click
 		Dim tmpText As String
-		Dim delNum As Short
-		Dim delStep As Short
+		Dim delNum As Double
+		Dim delStep As Double
 		Dim strBuf As String
 		Dim newStr As New System.Text.StringBuilder
 		Dim tmpItem As String
@@ -234,14 +234,14 @@ Partial Friend Class main_Renamed
 		delNum = Int(Val(frmDelChr.txtDelNum.Text))
 		delStep = Int(Val(frmDelChr.txtDelStep.Text))
 		
-		If delNum = 0 Then
+		If delNum < 1 Or delNum > 999 Then
 			Beep()
 			MessageBox.Show("「削除数」に1～999の数値を入れてください　　", "Clipfan", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
 			Call RecoverAllButton()
 			Exit Sub
 		End If
 		
-		If delStep = 0 Then
+		If delStep < 1 Or delStep > 999 Then
 			Beep()
 			MessageBox.Show("「削除間隔」に1～999の数値を入れてください　　", "Clipfan", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
 			Call RecoverAllButton()

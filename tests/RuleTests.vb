@@ -27,6 +27,11 @@ Public Class RuleTests
                 ' A pasted number too large for a Short gets the same warning.
                 Forms.frmDelNulLine.txtNulLineMax.Text = "9E99"
                 Assert.Contains("0～9999の数値", Refused(f.cmdDelNulLine, "a"))
+                Forms.frmDelString.txtDelNumber.Text = "9E9"
+                Assert.Contains("1～9999の数値", Refused(f.cmdDelString, "a"))
+                ' A pasted negative count is refused too.
+                Forms.frmDelChr.txtDelNum.Text = "-1"
+                Assert.Contains("「削除数」に1～999の数値", Refused(f.cmdDelChr, "abc"))
             End Sub)
     End Sub
 
